@@ -61,9 +61,10 @@ Partial Public Class Form1
                         tslZpráva.Text = "Poznámka nebyla uložena"
                     End If
                 End If
+            ElseIf cestapoznámky <> "nothing" Then
+                rtBox.SaveFile(cestapoznámky, RichTextBoxStreamType.RichText)
+                tslZpráva.Text = "Poznámka uložena"
             End If
-            rtBox.SaveFile(cestapoznámky, RichTextBoxStreamType.RichText)
-            tslZpráva.Text = "Poznámka uložena"
         End If
         velikostpoznamky()
     End Sub

@@ -187,15 +187,15 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub KryptonButton34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub KryptonButton34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VložitToolStripMenuItem.Click
         rtBox.Paste()
     End Sub
 
-    Private Sub KryptonButton35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub KryptonButton35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KopírovatToolStripMenuItem.Click
         rtBox.Copy()
     End Sub
 
-    Private Sub KryptonButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton2.Click
+    Private Sub KryptonButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton2.Click, VyjmoutToolStripMenuItem.Click
         rtBox.Cut()
     End Sub
 
@@ -344,7 +344,7 @@ Partial Public Class Form1
         checkPrint = 0
     End Sub
 
-    Private Sub KryptonButton27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub KryptonButton27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReaktivaceToolStripMenuItem.Click
         AktivacniDialog.ShowDialog()
 
     End Sub
@@ -529,6 +529,50 @@ Partial Public Class Form1
         NotifyIcon1.Visible = True
         Me.ShowInTaskbar = False
 
+    End Sub
+
+    Private Sub KryptonRadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonRadioButton1.CheckedChanged
+        KryptonManager1.GlobalPaletteMode = ComponentFactory.Krypton.Toolkit.PaletteModeManager.Office2007Black
+    End Sub
+
+    Private Sub Průhlednost_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click, ToolStripMenuItem3.Click, ToolStripMenuItem4.Click, ToolStripMenuItem5.Click, ToolStripMenuItem1.Click, ToolStripMenuItem6.Click, ToolStripMenuItem10.Click, ToolStripMenuItem7.Click, ToolStripMenuItem8.Click, ToolStripMenuItem9.Click
+        Me.Opacity = 1 - Val(sender.Text) / 100
+    End Sub
+
+    Private Sub VždyNahořeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VždyNahořeToolStripMenuItem.Click
+        VždyNahořeToolStripMenuItem.Checked = Not VždyNahořeToolStripMenuItem.Checked
+    End Sub
+
+    Private Sub VždyNahořeToolStripMenuItem_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VždyNahořeToolStripMenuItem.CheckedChanged
+        Me.TopMost = VždyNahořeToolStripMenuItem.Checked
+        ini.Write("Settings", "Top", VždyNahořeToolStripMenuItem.Checked)
+    End Sub
+
+    Private Sub Form1_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Resize
+        If Me.WindowState = FormWindowState.Minimized And chbAutoHide.Checked = True Then Button1_Click(sender, e)
+    End Sub
+
+    Private Sub NotifyIcon1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NotifyIcon1.Click
+        Me.ShowInTaskbar = True
+        Me.WindowState = FormWindowState.Normal
+        NotifyIcon1.Visible = False
+    End Sub
+
+    Private Sub KontrolaAktivace_Execute(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KontrolaAktivace.Execute
+        'Aktivováno je jen to, co zapíše úspěšná aktivace v AktivacniDialog.
+        If iniAct.ReadString("Gold! MyMemory", "verze", "") = verzeprogramu And (iniAct.ReadString("ActDate", "1321-0391-1518", "") = "0237291588" Or iniAct.ReadString("ActDate", "0024-0012-2009", "") = "1515881515") Then
+            stavaktivace = "Program je aktivován"
+        Else
+            stavaktivace = "Program není aktivován"
+            'Dialog jen při kontrole po startu, ne při pozdějším dotazu na stav.
+            If kontrolastavuaktivace = False Then AktivacniDialog.ShowDialog()
+        End If
+        kontrolastavuaktivace = True
+    End Sub
+
+    Private Sub StavAktivaceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StavAktivaceToolStripMenuItem.Click
+        KontrolaAktivace.PerformExecute()
+        MsgBox(stavaktivace, MsgBoxStyle.Information, "Stav aktivace")
     End Sub
 
 

@@ -297,6 +297,10 @@ Namespace ComponentFactory.Krypton.Toolkit
             MyBase.OnClick(e)
             RaiseEvent LinkClicked(Me, e)
         End Sub
+
+        Public Sub PerformClick()
+            OnClick(EventArgs.Empty)
+        End Sub
     End Class
 
     ''' <summary>A bar that shows an image, a bold heading and a description.</summary>
