@@ -93,12 +93,18 @@ Public Class Program
         WaitFor(Function() Not dialog.Visible)
     End Sub
 
+    ''' <summary>Runs f on the UI thread; a window that it left open unawares fails the test instead of hanging it.</summary>
     Public Function Ui(Of T)(ByVal f As Func(Of T)) As T
-        Return CType(Form.Invoke(f), T)
+        Dim result As IAsyncResult = Form.BeginInvoke(f)
+        If Not result.AsyncWaitHandle.WaitOne(30000) Then Throw New TimeoutException("A modal window is open")
+        Return CType(Form.EndInvoke(result), T)
     End Function
 
     Public Sub Ui(ByVal a As Action)
-        Form.Invoke(a)
+        Ui(Function()
+               a()
+               Return True
+           End Function)
     End Sub
 
     ''' <summary>Does what opens a modal window and returns that window, once it is shown.</summary>
@@ -122,6 +128,15 @@ Public Class Program
         Answer(box, result)
         Return text
     End Function
+
+    ''' <summary>Types the path into a file dialog's name box and presses its Save or Open.</summary>
+    Public Sub ChooseFile(ByVal dialog As Form, ByVal path As String)
+        Ui(Sub()
+               AllControls(dialog).OfType(Of ComboBox)().First(Function(c) Not c.Text.Contains("(*.")).Text = path
+               AllControls(dialog).OfType(Of Button)().First(Function(b) b.Text = "Save" Or b.Text = "Open").PerformClick()
+           End Sub)
+        WaitFor(Function() Not Ui(Function() dialog.Visible))
+    End Sub
 
     Public Shared Function AllControls(ByVal c As Control) As IEnumerable(Of Control)
         Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(AllControls(x)))

@@ -1,0 +1,323 @@
+Imports Gold__MyMemory_2
+
+''' <summary>The main window's note jobs, in one started program.</summary>
+Public Class NoteTests
+    Implements IClassFixture(Of Started)
+
+    Private ReadOnly p As Program
+    Private ReadOnly f As Form1
+
+    Public Sub New(ByVal s As Started)
+        p = s.P
+        f = p.Form
+    End Sub
+
+    ''' <summary>The note's text; Mono's RichTextBox ends it with a line feed of its own.</summary>
+    Private Function NoteText() As String
+        Return p.Ui(Function() f.rtBox.Text.TrimEnd(ChrW(10)))
+    End Function
+
+    Private Function Status() As String
+        Return p.Ui(Function() f.tslZpráva.Text)
+    End Function
+
+    <Fact>
+    Public Sub SwitchingNotesSavesTheOpenOneAndOpensTheChosenOne()
+        p.Ui(Sub()
+                 f.btnPoz1.PerformClick()
+                 f.rtBox.Text = "first note"
+                 f.btnPoz2.PerformClick()
+             End Sub)
+        Assert.Contains("first note", File.ReadAllText(Program.NoteFile("white")))
+        Assert.Equal("", NoteText())
+        Assert.True(File.Exists(Program.NoteFile("yellow")))
+        Assert.Equal(Color.FromArgb(255, 231, 224), p.Ui(Function() f.rtBox.BackColor))
+        Assert.True(p.Ui(Function() f.btnPoz2.Checked And Not f.btnPoz1.Checked))
+        Assert.Same(p.Ui(Function() f.btnPoz2.Values.Image), p.Ui(Function() f.KryptonHeader1.Values.Image))
+        p.Ui(Sub() f.btnPozV2.PerformClick())
+        Assert.True(File.Exists(Path.Combine(Program.Dir, "publblack.rtf")))
+        Assert.Equal("Tato poznámka je shodná pro všechny uživatele tohoto počítače", Status())
+        p.Ui(Sub() f.btnPoz1.PerformClick())
+        Assert.Equal("first note", NoteText())
+    End Sub
+
+    <Fact>
+    Public Sub AutosaveSavesOnThe50thChangeButNotAScratchNote()
+        p.Ui(Sub()
+                 f.chbAutoSave.Checked = True
+                 f.btnPoz3.PerformClick()
+                 For i As Integer = 1 To 49
+                     f.rtBox.AppendText("a")
+                 Next
+             End Sub)
+        Assert.Equal(49, p.Ui(Function() f.ToolStripProgressBar1.Value))
+        Assert.DoesNotContain("aaaa", File.ReadAllText(Program.NoteFile("orange")))
+        p.Ui(Sub() f.rtBox.AppendText("a"))
+        Assert.Contains(New String("a"c, 50), File.ReadAllText(Program.NoteFile("orange")))
+        Assert.Equal(0, p.Ui(Function() f.ToolStripProgressBar1.Value))
+        Assert.Equal("Poznámka automaticky uložena", Status())
+        p.Ui(Sub()
+                 f.btnSouPra.PerformClick()
+                 For i As Integer = 1 To 49
+                     f.rtBox.AppendText("b")
+                 Next
+             End Sub)
+        Assert.StartsWith("Poznámku nelze automaticky uložit", Status())
+        p.Ui(Sub()
+                 f.rtBox.Text = ""
+                 f.btnPoz3.PerformClick()
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub NoteNameIsKeptInSetIniAndShownOnItsButtonAndHeader()
+        p.Ui(Sub()
+                 f.btnPoz5.PerformClick()
+                 f.ToolStripTextBox1.Text = "Nakupy"
+                 f.btnPoz6.PerformClick()
+             End Sub)
+        Assert.Contains("pink=Nakupy", File.ReadAllText(Program.Ini))
+        Assert.Equal("Nakupy", p.Ui(Function() f.btnPoz5.Text))
+        p.Ui(Sub() f.btnPoz5.PerformClick())
+        Assert.Equal("Nakupy", p.Ui(Function() f.KryptonHeader1.Values.Heading))
+    End Sub
+
+    <Fact>
+    Public Sub ClearEmptiesAndSavesTheNoteOnlyAfterYes()
+        p.Ui(Sub()
+                 f.btnPoz7.PerformClick()
+                 f.rtBox.Text = "keep me"
+             End Sub)
+        p.MessageOf(Sub() f.KryptonButton28.PerformClick(), DialogResult.No)
+        Assert.Equal("keep me", NoteText())
+        p.MessageOf(Sub() f.KryptonButton28.PerformClick(), DialogResult.Yes)
+        Assert.Equal("", NoteText())
+        Assert.DoesNotContain("keep me", File.ReadAllText(Program.NoteFile("azur")))
+    End Sub
+
+    <Fact>
+    Public Sub ScratchNoteIsSavedToTheChosenFileAndAnExternalFileOpensAndSaves()
+        Dim external As String = Path.Combine(Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString())).FullName, "external.rtf")
+        p.Ui(Sub()
+                 f.btnSouPra.PerformClick()
+                 f.rtBox.Text = "scratch text"
+             End Sub)
+        p.Answer(p.Modal(Sub() f.KryptonButton17.PerformClick()), DialogResult.Cancel)
+        Assert.Equal("Poznámka nebyla uložena", Status())
+        p.ChooseFile(p.Modal(Sub() f.KryptonButton17.PerformClick()), external)
+        Assert.Contains("scratch text", File.ReadAllText(external))
+        p.Ui(Sub()
+                 f.btnPoz8.PerformClick()
+                 f.btnSouPra.PerformClick()
+             End Sub)
+        p.ChooseFile(p.Modal(Sub() f.KryptonButton18.PerformClick()), external)
+        Assert.Equal("scratch text", NoteText())
+        Assert.Equal("Externí soubor otevřen", Status())
+        p.Ui(Sub()
+                 f.rtBox.Text = "edited"
+                 f.KryptonButton17.PerformClick()
+             End Sub)
+        Assert.Contains("edited", File.ReadAllText(external))
+        p.Ui(Sub() f.rtBox.Text = "saved as")
+        p.ChooseFile(p.Modal(Sub() f.KryptonButton16.PerformClick()), Path.ChangeExtension(external, ".as.rtf"))
+        Assert.Contains("saved as", File.ReadAllText(Path.ChangeExtension(external, ".as.rtf")))
+        p.Ui(Sub() f.btnPoz8.PerformClick())
+    End Sub
+
+    <Fact>
+    Public Sub FormattingChangesTheSelectionAndSurvivesSaveAndReopen()
+        p.Ui(Sub()
+                 f.btnPoz9.PerformClick()
+                 f.rtBox.Text = "bold italic under sized"
+                 f.rtBox.Select(0, 4)
+                 f.KryptonButton29.PerformClick()
+                 f.rtBox.Select(5, 6)
+                 f.KryptonButton32.PerformClick()
+                 f.rtBox.Select(12, 5)
+                 f.KryptonButton31.PerformClick()
+                 f.rtBox.Select(18, 5)
+                 f.KryptonButton36.PerformClick()
+                 f.KryptonButton24.PerformClick()
+             End Sub)
+        'Mono's RichTextBox writes no paragraph alignment into its RTF: alignment lasts until the note is closed.
+        Assert.Equal(HorizontalAlignment.Center, p.Ui(Function() f.rtBox.SelectionAlignment))
+        p.Ui(Sub()
+                 f.KryptonButton23.PerformClick()
+                 f.btnPoz10.PerformClick()
+                 f.btnPoz9.PerformClick()
+             End Sub)
+        Assert.True(p.Ui(Function() f.rtBox.SelectionFont.Bold))
+        p.Ui(Sub() f.rtBox.Select(0, 4))
+        Assert.True(p.Ui(Function() f.rtBox.SelectionFont.Bold))
+        p.Ui(Sub() f.rtBox.Select(5, 6))
+        Assert.True(p.Ui(Function() f.rtBox.SelectionFont.Italic))
+        p.Ui(Sub() f.rtBox.Select(12, 5))
+        Assert.True(p.Ui(Function() f.rtBox.SelectionFont.Underline))
+        p.Ui(Sub() f.rtBox.Select(18, 5))
+        Assert.Equal(11, p.Ui(Function() f.rtBox.SelectionFont.Size))
+        p.Ui(Sub()
+                 f.KryptonButton33.PerformClick()
+                 f.rtBox.Select(0, 4)
+                 f.KryptonButton30.PerformClick()
+             End Sub)
+        Assert.Equal(9, p.Ui(Function() f.rtBox.SelectionFont.Size))
+        Assert.Equal(FontStyle.Regular, p.Ui(Function() f.rtBox.SelectionFont.Style))
+    End Sub
+
+    <Fact>
+    Public Sub FontSizeBelowTheLimitIsToldSo()
+        p.Ui(Sub()
+                 f.btnPoz10.PerformClick()
+                 f.rtBox.Text = "tiny"
+                 f.rtBox.SelectAll()
+                 f.rtBox.SelectionFont = New Font(f.rtBox.Font.FontFamily, 2)
+             End Sub)
+        Assert.Contains("Byl dosažen limit velikosti písma", p.MessageOf(Sub() f.KryptonButton33.PerformClick()))
+    End Sub
+
+    <Fact>
+    Public Sub SizeBoxFontDialogAndColourButtonFormatTheSelection()
+        p.Ui(Sub()
+                 f.btnPoz10.PerformClick()
+                 f.rtBox.Text = "colour me"
+                 f.rtBox.SelectAll()
+                 f.KryptonNumericUpDown2.Value = 20
+             End Sub)
+        Assert.Equal(20, p.Ui(Function() f.rtBox.SelectionFont.Size))
+        Dim fonts As Form = p.Modal(Sub() f.KryptonButton21.PerformClick())
+        p.Ui(Sub() Program.AllControls(fonts).OfType(Of ListBox)().First(Function(l) l.Items.Contains("14")).SelectedItem = "14")
+        p.Answer(fonts, DialogResult.OK)
+        Assert.Equal(14, p.Ui(Function() f.rtBox.SelectionFont.Size))
+        Dim picker As Form = p.Modal(Sub() f.KryptonColorButton1.PerformClick())
+        Assert.Equal("Čekám na výběr barvy", Status())
+        p.Ui(Sub() picker.Controls("Blue").Select())
+        p.Ui(Sub() CType(picker.Controls("Blue"), Button).PerformClick())
+        Program.WaitFor(Function() Not p.Ui(Function() picker.Visible))
+        Assert.Equal(Color.Blue.ToArgb(), p.Ui(Function() f.rtBox.SelectionColor.ToArgb()))
+        Assert.Equal("Poznámka změněna", Status())
+    End Sub
+
+    <Fact>
+    Public Sub ClipboardAndUndoWorkOnTheNote()
+        p.Ui(Sub()
+                 f.btnPoz4.PerformClick()
+                 f.rtBox.Text = "abc def"
+                 f.rtBox.Select(7, 0)
+                 f.rtBox.SelectedText = "!"
+                 f.KryptonButton5.PerformClick()
+             End Sub)
+        Assert.Equal("abc def", NoteText())
+        p.Ui(Sub() f.KryptonButton6.PerformClick())
+        Assert.Equal("abc def!", NoteText())
+        p.Ui(Sub()
+                 f.rtBox.Text = "abc def"
+                 f.rtBox.Select(0, 3)
+                 f.KryptonButton3.PerformClick()
+                 f.rtBox.Select(7, 0)
+                 f.KryptonButton4.PerformClick()
+             End Sub)
+        Assert.Equal("abc defabc", NoteText())
+        p.Ui(Sub()
+                 f.rtBox.Select(4, 3)
+                 f.KryptonButton2.PerformClick()
+             End Sub)
+        Assert.Equal("abc abc", NoteText())
+        Assert.Equal("def", p.Ui(Function() Clipboard.GetText()))
+        p.Ui(Sub() f.KryptonButton1.PerformClick())
+        Assert.False(p.Ui(Function() Clipboard.ContainsText()))
+    End Sub
+
+    <Fact>
+    Public Sub ContextMenuPastesCopiesAndCuts()
+        p.Ui(Sub()
+                 f.btnPoz4.PerformClick()
+                 f.rtBox.Text = "one two"
+                 f.rtBox.Select(0, 3)
+                 f.KopírovatToolStripMenuItem.PerformClick()
+                 f.rtBox.Select(7, 0)
+                 f.VložitToolStripMenuItem.PerformClick()
+                 f.rtBox.Select(0, 4)
+                 f.VyjmoutToolStripMenuItem.PerformClick()
+             End Sub)
+        Assert.Equal("twoone", NoteText())
+        Assert.Equal("one ", p.Ui(Function() Clipboard.GetText()))
+    End Sub
+
+    <Fact>
+    Public Sub TimeAndDateGoToTheTopAndTheClipboardKeepsWhatItHeld()
+        p.Ui(Sub()
+                 f.btnPoz4.PerformClick()
+                 f.rtBox.Text = "body"
+                 Clipboard.SetText("held")
+                 f.KryptonButton7.PerformClick()
+             End Sub)
+        Assert.StartsWith(TimeString, NoteText())
+        Assert.EndsWith("body", NoteText())
+        Assert.Equal("held", p.Ui(Function() Clipboard.GetText()))
+        p.Ui(Sub() f.KryptonButton10.PerformClick())
+        Assert.StartsWith(CStr(DateTime.Today), NoteText())
+        p.Ui(Sub() f.KryptonButton8.PerformClick())
+        Assert.StartsWith(Today.ToShortDateString(), NoteText())
+        Assert.Equal("held", p.Ui(Function() Clipboard.GetText()))
+    End Sub
+
+    <Fact>
+    Public Sub PrintPreviewPagesThroughTheWholeNote()
+        Dim pages As New List(Of Boolean)
+        p.Ui(Sub()
+                 f.btnPoz6.PerformClick()
+                 f.rtBox.Text = String.Join(vbLf, Enumerable.Range(1, 200).Select(Function(i) "line " & i))
+                 AddHandler f.PrintDocument1.PrintPage, Sub(s, e) pages.Add(e.HasMorePages)
+             End Sub)
+        Dim preview As Form = p.Modal(Sub() f.KryptonButton12.PerformClick())
+        Program.WaitFor(Function() pages.Count > 0 AndAlso Not pages.Last())
+        p.Ui(Sub() preview.Close())
+        Assert.True(pages.Count >= 2)
+        Assert.All(pages.Take(pages.Count - 1), Sub(more) Assert.True(more))
+    End Sub
+
+    <Fact>
+    Public Sub PageSetupOpensAndPrintGoesToTheChosenPrinter()
+        p.Answer(p.Modal(Sub() f.KryptonButton9.PerformClick()), DialogResult.Cancel)
+        Dim printed As Integer = 0
+        p.Ui(Sub() AddHandler f.PrintDocument1.EndPrint, Sub(s, e) printed += 1)
+        Dim print As Form = p.Modal(Sub() f.KryptonButton11.PerformClick())
+        p.Answer(print, DialogResult.Cancel)
+        Assert.Equal(0, printed)
+        print = p.Modal(Sub() f.KryptonButton11.PerformClick())
+        p.Answer(print, DialogResult.OK)
+        Program.WaitFor(Function() printed = 1)
+        Assert.Equal("PDF", p.Ui(Function() f.PrintDocument1.PrinterSettings.PrinterName))
+    End Sub
+
+    <Fact>
+    Public Sub SettingsPanelOpensAndCloses()
+        p.Ui(Sub() f.KryptonButton13.PerformClick())
+        Assert.True(p.Ui(Function() f.panel5.Visible))
+        p.Ui(Sub() f.KryptonButton15.PerformClick())
+        Assert.False(p.Ui(Function() f.panel5.Visible))
+    End Sub
+
+    <Fact>
+    Public Sub UpdateButtonComparesTheServersVersionWith23()
+        Dim www As String = Path.Combine(Path.GetTempPath(), "gmym-www")
+        Directory.CreateDirectory(Path.Combine(www, "aktual"))
+        Using New UpdateServer(Program.UpdatePort, Path.Combine(Program.Dir, "www"))
+            Assert.Contains("Používáte nejnovější verzi programu", p.MessageOf(Sub() f.KryptonButton20.PerformClick()))
+        End Using
+        File.WriteAllText(Path.Combine(www, "aktual", "vergmym.txt"), "2.4")
+        Using New UpdateServer(Program.UpdatePort, www)
+            Assert.Contains("Byla nalezena novější verze 2.4", p.MessageOf(Sub() f.KryptonButton20.PerformClick(), DialogResult.No))
+        End Using
+        Assert.Equal("Kontrola aktualizací dokončena", Status())
+        p.Ui(Sub() f.KryptonButton20.PerformClick())
+        Assert.Equal("CHYBA: Kontrolu aktualizací nelze dokončit", Status())
+    End Sub
+
+    <Fact>
+    Public Sub WebAndMailButtonsHandTheirAddressToTheDesktop()
+        'No program here takes a web or mailto address: Mono's Process.Start says so.
+        Assert.Throws(Of System.ComponentModel.Win32Exception)(Sub() p.Ui(Sub() f.KryptonButton26.PerformClick()))
+        Assert.Throws(Of System.ComponentModel.Win32Exception)(Sub() p.Ui(Sub() f.KryptonButton25.PerformClick()))
+    End Sub
+End Class
