@@ -302,6 +302,7 @@ Public Class NoteTests
     Public Sub UpdateButtonComparesTheServersVersionWith23()
         Dim www As String = Path.Combine(Path.GetTempPath(), "gmym-www")
         Directory.CreateDirectory(Path.Combine(www, "aktual"))
+        p.Ui(Sub() f.panel5.Visible = True)
         Using New UpdateServer(Program.UpdatePort, Path.Combine(Program.Dir, "www"))
             Assert.Contains("Používáte nejnovější verzi programu", p.MessageOf(Sub() f.KryptonButton20.PerformClick()))
         End Using
@@ -312,12 +313,63 @@ Public Class NoteTests
         Assert.Equal("Kontrola aktualizací dokončena", Status())
         p.Ui(Sub() f.KryptonButton20.PerformClick())
         Assert.Equal("CHYBA: Kontrolu aktualizací nelze dokončit", Status())
+        p.Ui(Sub() f.panel5.Visible = False)
     End Sub
 
     <Fact>
     Public Sub WebAndMailButtonsHandTheirAddressToTheDesktop()
         'No program here takes a web or mailto address: Mono's Process.Start says so.
-        Assert.Throws(Of System.ComponentModel.Win32Exception)(Sub() p.Ui(Sub() f.KryptonButton26.PerformClick()))
-        Assert.Throws(Of System.ComponentModel.Win32Exception)(Sub() p.Ui(Sub() f.KryptonButton25.PerformClick()))
+        p.Ui(Sub() f.panel5.Visible = True)
+        For Each button As Button In {f.KryptonButton26, f.KryptonButton25}
+            Dim ex As Exception = Assert.ThrowsAny(Of Exception)(Sub() p.Ui(Sub() button.PerformClick()))
+            Assert.IsType(Of System.ComponentModel.Win32Exception)(ex.InnerException)
+        Next
+        p.Ui(Sub() f.panel5.Visible = False)
+    End Sub
+
+    <Fact>
+    Public Sub ThemeBlackRecoloursThePanels()
+        p.Ui(Sub() f.KryptonRadioButton1.Checked = True)
+        Assert.Equal(Color.FromArgb(118, 118, 118), p.Ui(Function() f.KryptonPanel1.BackColor))
+        p.Ui(Sub() f.motivBlue.Checked = True)
+        Assert.Equal(Color.FromArgb(191, 219, 255), p.Ui(Function() f.KryptonPanel1.BackColor))
+    End Sub
+
+    <Fact>
+    Public Sub TransparencyMenuSetsOpacityAndAlwaysOnTopTogglesAndIsKept()
+        p.Ui(Sub() f.ToolStripMenuItem5.PerformClick())
+        Assert.Equal(0.7, p.Ui(Function() f.Opacity), 2)
+        p.Ui(Sub() f.ToolStripMenuItem2.PerformClick())
+        Assert.Equal(1.0, p.Ui(Function() f.Opacity), 2)
+        p.Ui(Sub() f.VždyNahořeToolStripMenuItem.PerformClick())
+        Assert.True(p.Ui(Function() f.TopMost And f.VždyNahořeToolStripMenuItem.Checked))
+        Assert.Contains("Top=True", File.ReadAllText(Program.Ini))
+        p.Ui(Sub() f.VždyNahořeToolStripMenuItem.PerformClick())
+        Assert.False(p.Ui(Function() f.TopMost Or f.VždyNahořeToolStripMenuItem.Checked))
+        Assert.Contains("Top=False", File.ReadAllText(Program.Ini))
+    End Sub
+
+    <Fact>
+    Public Sub MinimizingHidesToTheTrayWhenCheckedAndTheIconBringsTheWindowBack()
+        'Minimizing needs a window manager: the README's test command starts one.
+        p.Ui(Sub()
+                 f.chbAutoHide.Checked = False
+                 f.WindowState = FormWindowState.Minimized
+             End Sub)
+        Program.WaitFor(Function() p.Ui(Function() f.WindowState = FormWindowState.Minimized), 10)
+        Assert.False(p.Ui(Function() f.NotifyIcon1.Visible))
+        p.Ui(Sub() f.WindowState = FormWindowState.Normal)
+        Program.WaitFor(Function() p.Ui(Function() f.WindowState = FormWindowState.Normal), 10)
+        p.Ui(Sub()
+                 f.chbAutoHide.Checked = True
+                 f.WindowState = FormWindowState.Minimized
+             End Sub)
+        Program.WaitFor(Function() p.Ui(Function() f.NotifyIcon1.Visible), 10)
+        Assert.False(p.Ui(Function() f.ShowInTaskbar))
+        'A click on the tray icon, as the desktop reports it.
+        p.Ui(Sub() GetType(NotifyIcon).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.NotifyIcon1, {EventArgs.Empty}))
+        Assert.False(p.Ui(Function() f.NotifyIcon1.Visible))
+        Assert.Equal(FormWindowState.Normal, p.Ui(Function() f.WindowState))
+        Assert.True(p.Ui(Function() f.ShowInTaskbar))
     End Sub
 End Class

@@ -65,6 +65,7 @@ Public Class Program
                      For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
                          f.Dispose()
                      Next
+                     Gold__MyMemory_2.My.MyProject.Forms.AktivacniDialog = Nothing
                      ended.Set()
                  End Sub)
         Me.Ended = ended
@@ -109,7 +110,7 @@ Public Class Program
 
     ''' <summary>Does what opens a modal window and returns that window, once it is shown.</summary>
     Public Function Modal(ByVal a As Action) As Form
-        Dim before As Form() = Ui(Function() Application.OpenForms.Cast(Of Form)().ToArray())
+        Dim before As Form() = Ui(Function() Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible).ToArray())
         Form.BeginInvoke(a)
         Return WaitFor(Function() Ui(Function() Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible And Not before.Contains(f))))
     End Function
