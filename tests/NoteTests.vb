@@ -351,7 +351,18 @@ Public Class NoteTests
 
     <Fact>
     Public Sub MinimizingHidesToTheTrayWhenCheckedAndTheIconBringsTheWindowBack()
-        'Minimizing needs a window manager: the README's test command starts one.
+        'Minimizing needs a window manager: one runs for this test only.
+        Using wm As Process = Process.Start("openbox")
+            Threading.Thread.Sleep(2000)
+            Try
+                HideToTrayAndBack()
+            Finally
+                wm.Kill()
+            End Try
+        End Using
+    End Sub
+
+    Private Sub HideToTrayAndBack()
         p.Ui(Sub()
                  f.chbAutoHide.Checked = False
                  f.WindowState = FormWindowState.Minimized
