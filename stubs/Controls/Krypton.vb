@@ -122,21 +122,23 @@ Namespace ComponentFactory.Krypton.Toolkit
             End Set
         End Property
 
-        Friend Shared ReadOnly Property PanelColour As Color
-            Get
-                Select Case mode
-                    Case PaletteModeManager.Office2007Silver
-                        Return Color.FromArgb(221, 224, 227)
-                    Case PaletteModeManager.Office2007Black
-                        Return Color.FromArgb(118, 118, 118)
-                    Case Else
-                        Return Color.FromArgb(191, 219, 255)
-                End Select
-            End Get
-        End Property
+        ''' <summary>The palette's panel colour; a ribbon panel, such as a progress bar, is darker.</summary>
+        Friend Shared Function PanelColour(ByVal style As PaletteBackStyle) As Color
+            Dim c As Color
+            Select Case mode
+                Case PaletteModeManager.Office2007Silver
+                    c = Color.FromArgb(221, 224, 227)
+                Case PaletteModeManager.Office2007Black
+                    c = Color.FromArgb(118, 118, 118)
+                Case Else
+                    c = Color.FromArgb(191, 219, 255)
+            End Select
+            If style = PaletteBackStyle.ControlRibbon Then c = ControlPaint.Dark(c)
+            Return c
+        End Function
 
         Private Shared Sub Recolour(ByVal c As Control)
-            If TypeOf c Is KryptonPanel Then c.BackColor = PanelColour
+            If TypeOf c Is KryptonPanel Then c.BackColor = PanelColour(CType(c, KryptonPanel).PanelBackStyle)
             For Each child As Control In c.Controls
                 Recolour(child)
             Next
@@ -153,11 +155,21 @@ Namespace ComponentFactory.Krypton.Toolkit
         Inherits Panel
         Implements ISupportInitialize
 
-        Public Property PanelBackStyle As PaletteBackStyle
+        Private style As PaletteBackStyle
 
         Public Sub New()
-            BackColor = KryptonManager.PanelColour
+            BackColor = KryptonManager.PanelColour(style)
         End Sub
+
+        Public Property PanelBackStyle As PaletteBackStyle
+            Get
+                Return style
+            End Get
+            Set(ByVal value As PaletteBackStyle)
+                style = value
+                BackColor = KryptonManager.PanelColour(value)
+            End Set
+        End Property
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
