@@ -4,8 +4,8 @@ Imports Gold__MyMemory_2
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' The program started as a user starts it: its own Sub Main on a thread of its own, in the folder of
-''' its build. The test drives its windows through the UI thread and answers modal dialogs by finding
+''' The program started as a user starts it: its own Sub Main, on the tests' UI thread, in the folder
+''' of its build. The test drives its windows through the UI thread and answers modal dialogs by finding
 ''' the open form and pressing its button.
 ''' </summary>
 Public Class Program
@@ -27,6 +27,7 @@ Public Class Program
             run()
         Next
     End Sub
+
     Public Form As Form1
 
     ''' <summary>The program reaches the update server through http_proxy, set before any request.</summary>
