@@ -192,7 +192,7 @@ Public Class NoteTests
         Assert.Equal("Čekám na výběr barvy", Status())
         p.Ui(Sub() picker.Controls("Blue").Select())
         p.Ui(Sub() CType(picker.Controls("Blue"), Button).PerformClick())
-        Program.WaitFor(Function() Not p.Ui(Function() picker.Visible))
+        p.Closed(picker)
         Assert.Equal(Color.Blue.ToArgb(), p.Ui(Function() f.rtBox.SelectionColor.ToArgb()))
         Assert.Equal("Poznámka změněna", Status())
     End Sub
@@ -272,6 +272,7 @@ Public Class NoteTests
         Dim preview As Form = p.Modal(Sub() f.KryptonButton12.PerformClick())
         Program.WaitFor(Function() pages.Count > 0 AndAlso Not pages.Last())
         p.Ui(Sub() preview.Close())
+        p.Closed(preview)
         Assert.True(pages.Count >= 2)
         Assert.All(pages.Take(pages.Count - 1), Sub(more) Assert.True(more))
     End Sub

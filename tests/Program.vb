@@ -112,14 +112,24 @@ Public Class Program
     ''' <summary>Does what opens a modal window and returns that window, once it is shown.</summary>
     Public Function Modal(ByVal a As Action) As Form
         Dim before As Form() = Ui(Function() Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible).ToArray())
-        Form.BeginInvoke(a)
-        Return WaitFor(Function() Ui(Function() Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible And Not before.Contains(f))))
+        Dim opening As IAsyncResult = Form.BeginInvoke(a)
+        Dim dialog As Form = WaitFor(Function() Ui(Function() Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible And Not before.Contains(f))))
+        Openings(dialog) = opening
+        Return dialog
     End Function
+
+    Private ReadOnly Openings As New Dictionary(Of Form, IAsyncResult)
+
+    ''' <summary>Waits for the window to close and for what opened it to run to its end.</summary>
+    Public Sub Closed(ByVal dialog As Form)
+        WaitFor(Function() Not Ui(Function() dialog.Visible))
+        If Not Openings(dialog).AsyncWaitHandle.WaitOne(30000) Then Throw New TimeoutException("A modal window is open")
+    End Sub
 
     ''' <summary>Presses the button of a message box or dialog that gives this answer.</summary>
     Public Sub Answer(ByVal dialog As Form, ByVal result As DialogResult)
         Ui(Sub() AllControls(dialog).OfType(Of Button)().First(Function(b) b.DialogResult = result Or b.Text.Replace("&", "") = result.ToString()).PerformClick())
-        WaitFor(Function() Not Ui(Function() dialog.Visible))
+        Closed(dialog)
     End Sub
 
     ''' <summary>Does what shows a message box, returns its caption and text and presses its OK, Yes or No.</summary>
@@ -137,7 +147,7 @@ Public Class Program
                AllControls(dialog).OfType(Of ComboBox)().First(Function(c) Not c.Text.Contains("(*.")).Text = path
                AllControls(dialog).OfType(Of Button)().First(Function(b) b.Text = "Save" Or b.Text = "Open").PerformClick()
            End Sub)
-        WaitFor(Function() Not Ui(Function() dialog.Visible))
+        Closed(dialog)
     End Sub
 
     Public Shared Function AllControls(ByVal c As Control) As IEnumerable(Of Control)
