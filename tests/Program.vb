@@ -92,7 +92,7 @@ Public Class Program
     Public Sub SkipActivation(ByVal dialog As AktivacniDialog)
         WaitFor(Function() Ui(Function() dialog.KryptonButton3.Visible))
         Ui(Sub() dialog.KryptonButton3.PerformClick())
-        WaitFor(Function() Not dialog.Visible)
+        Closed(dialog)
     End Sub
 
     ''' <summary>Runs f on the UI thread; a window that it left open unawares fails the test instead of hanging it.</summary>
@@ -120,10 +120,10 @@ Public Class Program
 
     Private ReadOnly Openings As New Dictionary(Of Form, IAsyncResult)
 
-    ''' <summary>Waits for the window to close and for what opened it to run to its end.</summary>
+    ''' <summary>Waits for the window to close and for what opened it, if a test did, to run to its end.</summary>
     Public Sub Closed(ByVal dialog As Form)
         WaitFor(Function() Not Ui(Function() dialog.Visible))
-        If Not Openings(dialog).AsyncWaitHandle.WaitOne(30000) Then Throw New TimeoutException("A modal window is open")
+        If Openings.ContainsKey(dialog) AndAlso Not Openings(dialog).AsyncWaitHandle.WaitOne(30000) Then Throw New TimeoutException("A modal window is open")
     End Sub
 
     ''' <summary>Presses the button of a message box or dialog that gives this answer.</summary>

@@ -49,7 +49,8 @@ Public Class StartTests
                 Assert.Equal("last note", p.Ui(Function() f.rtBox.Text.TrimEnd(ChrW(10))))
                 Assert.Equal(New Size(1000, 800), p.Ui(Function() f.Size))
                 Assert.Equal(New Point(20, 30), p.Ui(Function() f.Location))
-                Assert.Equal("Kontrola aktualizací dokončena", p.Ui(Function() f.tslZpráva.Text))
+                'The check runs 10 s after the start, on a worker of its own.
+                Program.WaitFor(Function() p.Ui(Function() f.tslZpráva.Text = "Kontrola aktualizací dokončena"))
             End Using
         End Using
     End Sub
