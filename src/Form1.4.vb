@@ -371,7 +371,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Form1_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Shown
-
+        'Mono sizes the name box to its empty text at the first layout and ignores the designed size: set it again.
+        ToolStripTextBox1.Size = New Size(75, 25)
         KontrolaAktivace.PerformExecute()
 
     End Sub

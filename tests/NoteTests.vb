@@ -71,6 +71,8 @@ Public Class NoteTests
 
     <Fact>
     Public Sub NoteNameIsKeptInSetIniAndShownOnItsButtonAndHeader()
+        'The box that a user types the name into has its designed width once the program has started.
+        Assert.Equal(75, p.Ui(Function() f.ToolStripTextBox1.TextBox.Width))
         p.Ui(Sub()
                  f.btnPoz5.PerformClick()
                  f.ToolStripTextBox1.Text = "Nakupy"
