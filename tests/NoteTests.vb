@@ -374,7 +374,12 @@ Public Class NoteTests
         Assert.False(p.Ui(Function() f.NotifyIcon1.Visible))
         p.Ui(Sub() f.WindowState = FormWindowState.Normal)
         Program.WaitFor(Function() p.Ui(Function() f.WindowState = FormWindowState.Normal), 10)
+        'set.ini names another note as the last one, as after an earlier run.
+        Dim ini As New Gold__MyMemory_2.workIni.IniReader(Program.Ini)
+        ini.Write("Settings", "Last", "white")
         p.Ui(Sub()
+                 f.btnPoz2.PerformClick()
+                 f.rtBox.AppendText(" unsaved words")
                  f.chbAutoHide.Checked = True
                  f.WindowState = FormWindowState.Minimized
              End Sub)
@@ -385,5 +390,7 @@ Public Class NoteTests
         Assert.False(p.Ui(Function() f.NotifyIcon1.Visible))
         Assert.Equal(FormWindowState.Normal, p.Ui(Function() f.WindowState))
         Assert.True(p.Ui(Function() f.ShowInTaskbar))
+        Assert.True(p.Ui(Function() f.btnPoz2.Checked))
+        Assert.EndsWith(" unsaved words", NoteText())
     End Sub
 End Class

@@ -149,6 +149,13 @@ Namespace ComponentFactory.Krypton.Toolkit
         Inherits Form
         Public Property GroupBackStyle As PaletteBackStyle
         Public Property TextExtra As String
+        Private loaded As Boolean
+
+        'Mono raises Load again each time ShowInTaskbar makes a new window; .NET raises it once per form.
+        Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+            If Not loaded Then MyBase.OnLoad(e)
+            loaded = True
+        End Sub
     End Class
 
     Public Class KryptonPanel
