@@ -327,6 +327,8 @@ Partial Public Class Form1
     Private Sub KryptonButton11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton11.Click
         PrintDialog1.Document = PrintDocument1
         If PrintDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
+            'Mono's preview leaves its own controller on PrintDocument1 and keeps a printer one that it finds there.
+            PrintDocument1.PrintController = New Printing.StandardPrintController
             PrintDocument1.Print()
         End If
     End Sub

@@ -293,6 +293,38 @@ Public Class NoteTests
         Assert.Equal("PDF", p.Ui(Function() f.PrintDocument1.PrinterSettings.PrinterName))
     End Sub
 
+    ''' <summary>The jobs that CUPS has had, done or not.</summary>
+    Private Shared Function PrintJobs() As String()
+        Using lpstat As Process = Process.Start(New ProcessStartInfo("lpstat", "-W all -o") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Return lpstat.StandardOutput.ReadToEnd().Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Select(Function(l) l.Split(" "c)(0)).ToArray()
+        End Using
+    End Function
+
+    ''' <summary>Opens the preview, waits for it to make its pages, closes it and returns how many it showed.</summary>
+    Private Function PreviewPages() As Integer
+        Dim preview As Form = p.Modal(Sub() f.KryptonButton12.PerformClick())
+        Dim pageInfos As Reflection.FieldInfo = GetType(PrintPreviewControl).GetField("page_infos", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Dim pages As Array = Program.WaitFor(Function() p.Ui(Function() CType(pageInfos.GetValue(f.PrintPreviewDialog1.PrintPreviewControl), Array)))
+        p.Ui(Sub() preview.Close())
+        p.Closed(preview)
+        Return pages.Length
+    End Function
+
+    <Fact>
+    Public Sub PrintAfterPreviewGoesToThePrinterAndPreviewAfterPrintOnlyShowsThePage()
+        p.Ui(Sub()
+                 f.btnPoz6.PerformClick()
+                 f.rtBox.Text = "printed note"
+             End Sub)
+        Assert.Equal(1, PreviewPages())
+        Dim before As String() = PrintJobs()
+        p.Answer(p.Modal(Sub() f.KryptonButton11.PerformClick()), DialogResult.OK)
+        Assert.Single(PrintJobs().Except(before))
+        before = PrintJobs()
+        Assert.Equal(1, PreviewPages())
+        Assert.Empty(PrintJobs().Except(before))
+    End Sub
+
     <Fact>
     Public Sub SettingsPanelOpensAndCloses()
         p.Ui(Sub() f.KryptonButton13.PerformClick())
