@@ -44,6 +44,9 @@ Partial Public Class Form1
         ToolStripTextBox1.Text = nnnn
         velikostpoznamky()
         LoadTooltips()
+        'Mono keeps the undo history when a note is loaded, where Windows empties it, and adds all typing to its
+        'last typing step: Zpět would take what was typed in other notes away from this one.
+        rtBox.ClearUndo()
     End Sub
 
     Sub UložitZměny()

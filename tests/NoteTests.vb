@@ -229,6 +229,45 @@ Public Class NoteTests
         Assert.False(p.Ui(Function() Clipboard.ContainsText()))
     End Sub
 
+    ''' <summary>Types into the note with key events, which go to the active window's focused control.</summary>
+    Private Sub Type(ByVal keys As String)
+        p.Ui(Sub()
+                 f.rtBox.Focus()
+                 SendKeys.SendWait(keys)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub UndoAfterReopeningANoteKeepsItAndTakesBackOnlyWhatWasTypedSince()
+        WithWindowManager(AddressOf UndoAfterReopening)
+    End Sub
+
+    Private Sub UndoAfterReopening()
+        p.Ui(Sub() f.Activate())
+        Program.WaitFor(Function() p.Ui(Function() Form.ActiveForm Is f), 10)
+        p.Ui(Sub()
+                 f.btnPoz1.PerformClick()
+                 f.rtBox.Text = ""
+             End Sub)
+        Type("first words in white")
+        p.Ui(Sub()
+                 f.btnPoz7.PerformClick()
+                 f.rtBox.Text = ""
+             End Sub)
+        Type("azure text")
+        p.Ui(Sub()
+                 f.btnPoz1.PerformClick()
+                 f.KryptonButton5.PerformClick()
+             End Sub)
+        Assert.Equal("first words in white", NoteText())
+        Type(" more")
+        Assert.Contains(" more", NoteText())
+        p.Ui(Sub() f.KryptonButton5.PerformClick())
+        Assert.Equal("first words in white", NoteText())
+        p.Ui(Sub() f.btnPoz7.PerformClick())
+        Assert.Contains("first words in white", File.ReadAllText(Program.NoteFile("white")))
+    End Sub
+
     <Fact>
     Public Sub ContextMenuPastesCopiesAndCuts()
         p.Ui(Sub()
@@ -386,11 +425,15 @@ Public Class NoteTests
 
     <Fact>
     Public Sub MinimizingHidesToTheTrayWhenCheckedAndTheIconBringsTheWindowBack()
-        'Minimizing needs a window manager: one runs for this test only.
+        WithWindowManager(AddressOf HideToTrayAndBack)
+    End Sub
+
+    ''' <summary>Minimizing, and keys that go to the active window, need a window manager: one runs for the test only.</summary>
+    Private Shared Sub WithWindowManager(ByVal test As Action)
         Using wm As Process = Process.Start("openbox")
             Threading.Thread.Sleep(2000)
             Try
-                HideToTrayAndBack()
+                test()
             Finally
                 wm.Kill()
             End Try
@@ -410,7 +453,7 @@ Public Class NoteTests
         Dim ini As New Gold__MyMemory_2.workIni.IniReader(Program.Ini)
         ini.Write("Settings", "Last", "white")
         p.Ui(Sub()
-                 f.btnPoz2.PerformClick()
+                 f.btnPozV1.PerformClick()
                  f.rtBox.AppendText(" unsaved words")
                  f.chbAutoHide.Checked = True
                  f.WindowState = FormWindowState.Minimized
@@ -422,7 +465,7 @@ Public Class NoteTests
         Assert.False(p.Ui(Function() f.NotifyIcon1.Visible))
         Assert.Equal(FormWindowState.Normal, p.Ui(Function() f.WindowState))
         Assert.True(p.Ui(Function() f.ShowInTaskbar))
-        Assert.True(p.Ui(Function() f.btnPoz2.Checked))
+        Assert.True(p.Ui(Function() f.btnPozV1.Checked))
         Assert.EndsWith(" unsaved words", NoteText())
     End Sub
 End Class

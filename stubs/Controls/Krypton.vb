@@ -152,8 +152,12 @@ Namespace ComponentFactory.Krypton.Toolkit
         Private loaded As Boolean
 
         'Mono raises Load again each time ShowInTaskbar makes a new window; .NET raises it once per form.
+        'Form's own OnLoad still runs each time, as it puts the new window back among the open forms.
+        Public Shadows Event Load As EventHandler
+
         Protected Overrides Sub OnLoad(ByVal e As EventArgs)
-            If Not loaded Then MyBase.OnLoad(e)
+            MyBase.OnLoad(e)
+            If Not loaded Then RaiseEvent Load(Me, e)
             loaded = True
         End Sub
     End Class
