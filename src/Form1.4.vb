@@ -373,8 +373,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Form1_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Shown
-        'Mono sizes the name box to its empty text at the first layout and ignores the designed size: set it again.
-        ToolStripTextBox1.Size = New Size(75, 25)
+        'Mono's tool strip sizes the name box to its text, at first empty, and not to its designed width: hold it there.
+        ToolStripTextBox1.TextBox.MinimumSize = New Size(75, 0)
+        ToolStripTextBox1.TextBox.MaximumSize = New Size(75, 0)
         KontrolaAktivace.PerformExecute()
 
     End Sub

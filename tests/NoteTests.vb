@@ -71,8 +71,10 @@ Public Class NoteTests
 
     <Fact>
     Public Sub NoteNameIsKeptInSetIniAndShownOnItsButtonAndHeader()
-        'The box that a user types the name into has its designed width once the program has started.
+        'The box that a user types the name into keeps its designed width on the strip, clear of the next item.
+        p.Ui(Sub() f.ToolStrip1.PerformLayout())
         Assert.Equal(75, p.Ui(Function() f.ToolStripTextBox1.TextBox.Width))
+        Assert.True(p.Ui(Function() f.ToolStripDropDownButton1.Bounds.Left >= f.ToolStripTextBox1.TextBox.Right))
         p.Ui(Sub()
                  f.btnPoz5.PerformClick()
                  f.ToolStripTextBox1.Text = "Nakupy"
