@@ -312,10 +312,8 @@ Public Class NoteTests
                  f.rtBox.Text = String.Join(vbLf, Enumerable.Range(1, 200).Select(Function(i) "line " & i))
                  AddHandler f.PrintDocument1.PrintPage, Sub(s, e) pages.Add(e.HasMorePages)
              End Sub)
-        Dim preview As Form = p.Modal(Sub() f.KryptonButton12.PerformClick())
-        Program.WaitFor(Function() pages.Count > 0 AndAlso Not pages.Last())
-        p.Ui(Sub() preview.Close())
-        p.Closed(preview)
+        Dim shown As Integer = PreviewPages()
+        Assert.Equal(pages.Count, shown)
         Assert.True(pages.Count >= 2)
         Assert.All(pages.Take(pages.Count - 1), Sub(more) Assert.True(more))
     End Sub
