@@ -42,6 +42,26 @@ Public Class NoteTests
     End Sub
 
     <Fact>
+    Public Sub VisitingANoteWithoutTypingLeavesItsFileAsItWasAndTheHeaderCountsItsText()
+        p.Ui(Sub()
+                 f.btnPoz6.PerformClick()
+                 f.rtBox.Text = "violet" & vbLf & "lines"
+                 f.btnPoz8.PerformClick()
+             End Sub)
+        Dim saved As String = File.ReadAllText(Program.NoteFile("violet"))
+        For i As Integer = 1 To 3
+            p.Ui(Sub()
+                     f.btnPoz6.PerformClick()
+                     f.btnPoz8.PerformClick()
+                 End Sub)
+        Next
+        Assert.Equal(saved, File.ReadAllText(Program.NoteFile("violet")))
+        p.Ui(Sub() f.btnPoz6.PerformClick())
+        Assert.Equal("violet" & vbLf & "lines", p.Ui(Function() f.rtBox.Text))
+        Assert.StartsWith("Počet znaků: 12;", p.Ui(Function() f.KryptonHeader1.Values.Description))
+    End Sub
+
+    <Fact>
     Public Sub AutosaveSavesOnThe50thChangeButNotAScratchNote()
         p.Ui(Sub()
                  f.chbAutoSave.Checked = True
@@ -268,6 +288,28 @@ Public Class NoteTests
         Assert.Equal("first words in white", NoteText())
         p.Ui(Sub() f.btnPoz7.PerformClick())
         Assert.Contains("first words in white", File.ReadAllText(Program.NoteFile("white")))
+    End Sub
+
+    <Fact>
+    Public Sub UndoAfterOpeningAFileTakesBackOnlyWhatWasTypedSince()
+        WithWindowManager(AddressOf UndoAfterOpeningAFile)
+    End Sub
+
+    Private Sub UndoAfterOpeningAFile()
+        Dim external As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".rtf")
+        File.WriteAllText(external, "{\rtf1\ansi x\par y\par}")
+        p.Ui(Sub() f.Activate())
+        Program.WaitFor(Function() p.Ui(Function() Form.ActiveForm Is f), 10)
+        p.Ui(Sub() f.btnSouPra.PerformClick())
+        Type("scratch words")
+        Dim box As Form = p.Modal(Sub() f.KryptonButton18.PerformClick())
+        p.ChooseFile(p.Modal(Sub() Program.AllControls(box).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "No").PerformClick()), external)
+        p.Closed(box)
+        Assert.Equal("x" & vbLf & "y", p.Ui(Function() f.rtBox.Text))
+        Type("^{END} ext")
+        Assert.Equal("x" & vbLf & "y ext", p.Ui(Function() f.rtBox.Text))
+        p.Ui(Sub() f.KryptonButton5.PerformClick())
+        Assert.Equal("x" & vbLf & "y", p.Ui(Function() f.rtBox.Text))
     End Sub
 
     <Fact>

@@ -8,6 +8,18 @@ Namespace rtbPrint
         Inherits RichTextBox
 
         ''' <summary>
+        ''' Loads as on Windows: Mono's reader reads the \par that ends the last line as one more line, so it is
+        ''' left out, and Mono's LoadFile keeps the undo history and raises no TextChanged.
+        ''' </summary>
+        Public Shadows Sub LoadFile(ByVal path As String, ByVal fileType As RichTextBoxStreamType)
+            Dim bytes As System.Text.Encoding = System.Text.Encoding.GetEncoding(28591)
+            Dim rtf As String = System.Text.RegularExpressions.Regex.Replace(IO.File.ReadAllText(path, bytes), "\\par\s*}\s*$", "}")
+            MyBase.LoadFile(New IO.MemoryStream(bytes.GetBytes(rtf)), fileType)
+            ClearUndo()
+            OnTextChanged(EventArgs.Empty)
+        End Sub
+
+        ''' <summary>
         ''' Draws the text from charFrom to charTo into the page's margins and returns the index of the
         ''' first character that did not fit, so that the caller prints the rest on the next page.
         ''' </summary>
