@@ -253,6 +253,8 @@ Public Class NoteTests
 
     ''' <summary>Types into the note with key events, which go to the active window's focused control.</summary>
     Private Sub Type(ByVal keys As String)
+        p.Ui(Sub() f.Activate())
+        Program.WaitFor(Function() p.Ui(Function() Form.ActiveForm Is f), 10)
         p.Ui(Sub()
                  f.rtBox.Focus()
                  SendKeys.SendWait(keys)
@@ -265,8 +267,6 @@ Public Class NoteTests
     End Sub
 
     Private Sub UndoAfterReopening()
-        p.Ui(Sub() f.Activate())
-        Program.WaitFor(Function() p.Ui(Function() Form.ActiveForm Is f), 10)
         p.Ui(Sub()
                  f.btnPoz1.PerformClick()
                  f.rtBox.Text = ""
@@ -298,12 +298,10 @@ Public Class NoteTests
     Private Sub UndoAfterOpeningAFile()
         Dim external As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".rtf")
         File.WriteAllText(external, "{\rtf1\ansi x\par y\par}")
-        p.Ui(Sub() f.Activate())
-        Program.WaitFor(Function() p.Ui(Function() Form.ActiveForm Is f), 10)
         p.Ui(Sub() f.btnSouPra.PerformClick())
         Type("scratch words")
         Dim box As Form = p.Modal(Sub() f.KryptonButton18.PerformClick())
-        p.ChooseFile(p.Modal(Sub() Program.AllControls(box).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "No").PerformClick()), external)
+        p.ChooseFile(p.Modal(Sub() Program.ButtonFor(box, DialogResult.No).PerformClick()), external)
         p.Closed(box)
         Assert.Equal("x" & vbLf & "y", p.Ui(Function() f.rtBox.Text))
         Type("^{END} ext")

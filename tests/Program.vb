@@ -126,9 +126,14 @@ Public Class Program
         If Openings.ContainsKey(dialog) AndAlso Not Openings(dialog).AsyncWaitHandle.WaitOne(30000) Then Throw New TimeoutException("A modal window is open")
     End Sub
 
+    ''' <summary>The button of a message box or dialog that gives this answer.</summary>
+    Public Shared Function ButtonFor(ByVal dialog As Form, ByVal result As DialogResult) As Button
+        Return AllControls(dialog).OfType(Of Button)().First(Function(b) b.DialogResult = result Or b.Text.Replace("&", "") = result.ToString())
+    End Function
+
     ''' <summary>Presses the button of a message box or dialog that gives this answer.</summary>
     Public Sub Answer(ByVal dialog As Form, ByVal result As DialogResult)
-        Ui(Sub() AllControls(dialog).OfType(Of Button)().First(Function(b) b.DialogResult = result Or b.Text.Replace("&", "") = result.ToString()).PerformClick())
+        Ui(Sub() ButtonFor(dialog, result).PerformClick())
         Closed(dialog)
     End Sub
 
