@@ -272,7 +272,7 @@ Partial Public Class Form1
             FileOpen(1, My.Application.Info.DirectoryPath & "\dwn.txt", OpenMode.Input)
             Dim radek As String = LineInput(1)
             FileClose(1)
-            If radek > verzeprogramu Then
+            If New Version(radek) > New Version(verzeprogramu) Then
                 If MsgBox("Byla nalezena novější verze " & radek & vbNewLine & "Chcete jí stáhnout a nainstalovat?", MsgBoxStyle.YesNo, "Kontrola aktualizací") = MsgBoxResult.Yes Then
                     My.Computer.Network.DownloadFile("http://updates.example/download/gmym.exe", My.Application.Info.DirectoryPath & "\gmym.exe", Nothing, Nothing, True, 999999, True)
 
@@ -283,6 +283,7 @@ Partial Public Class Form1
 
             tslZpráva.Text = "Kontrola aktualizací dokončena"
         Catch ex As Exception
+            FileClose(1)
             tslZpráva.Text = "CHYBA: Kontrolu aktualizací nelze dokončit"
         End Try
     End Sub

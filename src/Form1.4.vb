@@ -119,7 +119,9 @@ Partial Public Class Form1
                 fontnow = rtBox.SelectionFont
 
                 If Not rtBox.SelectionFont.Bold Then
-                    fsNewStyle = FontStyle.Bold
+                    fsNewStyle = fontnow.Style Or FontStyle.Bold
+                Else
+                    fsNewStyle = fontnow.Style And Not FontStyle.Bold
                 End If
                 rtBox.SelectionFont = New Font(fontnow.FontFamily, fontnow.Size, fsNewStyle)
             End If
@@ -134,7 +136,9 @@ Partial Public Class Form1
             If rtBox.SelectionFont IsNot Nothing Then
                 fontnow = rtBox.SelectionFont
                 If Not rtBox.SelectionFont.Italic Then
-                    fsNewStyle = FontStyle.Italic
+                    fsNewStyle = fontnow.Style Or FontStyle.Italic
+                Else
+                    fsNewStyle = fontnow.Style And Not FontStyle.Italic
                 End If
                 rtBox.SelectionFont = New Font(fontnow.FontFamily, fontnow.Size, fsNewStyle)
             End If
@@ -149,7 +153,9 @@ Partial Public Class Form1
             If rtBox.SelectionFont IsNot Nothing Then
                 fontnow = rtBox.SelectionFont
                 If Not rtBox.SelectionFont.Underline Then
-                    fsNewStyle = FontStyle.Underline
+                    fsNewStyle = fontnow.Style Or FontStyle.Underline
+                Else
+                    fsNewStyle = fontnow.Style And Not FontStyle.Underline
                 End If
                 rtBox.SelectionFont = New Font(fontnow.FontFamily, fontnow.Size, fsNewStyle)
             End If
@@ -173,7 +179,7 @@ Partial Public Class Form1
 
     Private Sub KryptonButton36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton36.Click
         Try
-            rtBox.SelectionFont = New Font(rtBox.Font.FontFamily, rtBox.SelectionFont.Size + 2)
+            If rtBox.SelectionFont IsNot Nothing Then rtBox.SelectionFont = New Font(rtBox.SelectionFont.FontFamily, rtBox.SelectionFont.Size + 2, rtBox.SelectionFont.Style)
         Catch ex As Exception
             MsgBox("Byl dosažen limit velikosti písma")
         End Try
@@ -181,7 +187,7 @@ Partial Public Class Form1
 
     Private Sub KryptonButton33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton33.Click
         Try
-            rtBox.SelectionFont = New Font(rtBox.Font.FontFamily, rtBox.SelectionFont.Size - 2)
+            If rtBox.SelectionFont IsNot Nothing Then rtBox.SelectionFont = New Font(rtBox.SelectionFont.FontFamily, rtBox.SelectionFont.Size - 2, rtBox.SelectionFont.Style)
         Catch ex As Exception
             MsgBox("Byl dosažen limit velikosti písma")
         End Try
@@ -278,7 +284,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub KryptonNumericUpDown2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonNumericUpDown2.ValueChanged
-        rtBox.SelectionFont = New Font(rtBox.Font.FontFamily, KryptonNumericUpDown2.Value)
+        Dim fontnow As Font = If(rtBox.SelectionFont, rtBox.Font)
+        rtBox.SelectionFont = New Font(fontnow.FontFamily, KryptonNumericUpDown2.Value, fontnow.Style)
     End Sub
 
     Private Sub KryptonCheckButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -358,7 +365,7 @@ Partial Public Class Form1
             FileOpen(1, My.Application.Info.DirectoryPath & "\dwn.txt", OpenMode.Input)
             Dim verzeco As String = LineInput(1)
             FileClose(1)
-            If verzeco > verzeprogramu Then
+            If New Version(verzeco) > New Version(verzeprogramu) Then
                 If MsgBox("Byla nalezena novější verze " & verzeco & vbCrLf & "Chcete jí stáhnout a nainstalovat?", MsgBoxStyle.YesNo, "Kontrola aktualizací") = MsgBoxResult.Yes Then
                     My.Computer.Network.DownloadFile("http://notes.example/download/gmym.exe", My.Application.Info.DirectoryPath & "\gmym.exe", Nothing, Nothing, True, 999999, True)
                     Process.Start(My.Application.Info.DirectoryPath & "\gmym.exe")
@@ -368,6 +375,7 @@ Partial Public Class Form1
             End If
             tslZpráva.Text = "Kontrola aktualizací dokončena"
         Catch ex As Exception
+            FileClose(1)
             tslZpráva.Text = "CHYBA: Kontrolu aktualizací nelze dokončit"
         End Try
     End Sub

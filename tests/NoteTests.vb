@@ -186,7 +186,30 @@ Public Class NoteTests
              End Sub)
         Assert.Equal(9, p.Ui(Function() f.rtBox.SelectionFont.Size))
         Assert.Equal(FontStyle.Regular, p.Ui(Function() f.rtBox.SelectionFont.Style))
+        'Each style button turns its own style on or off and keeps the others; the size buttons keep the font.
+        p.Ui(Sub()
+                 f.rtBox.Select(5, 6)
+                 f.KryptonButton29.PerformClick()
+             End Sub)
+        Assert.Equal(FontStyle.Bold Or FontStyle.Italic, p.Ui(Function() f.rtBox.SelectionFont.Style))
+        p.Ui(Sub() f.KryptonButton31.PerformClick())
+        Assert.Equal(FontStyle.Bold Or FontStyle.Italic Or FontStyle.Underline, p.Ui(Function() f.rtBox.SelectionFont.Style))
+        p.Ui(Sub() f.KryptonButton32.PerformClick())
+        Assert.Equal(FontStyle.Bold Or FontStyle.Underline, p.Ui(Function() f.rtBox.SelectionFont.Style))
+        p.Ui(Sub() f.KryptonButton29.PerformClick())
+        Assert.Equal(FontStyle.Underline, p.Ui(Function() f.rtBox.SelectionFont.Style))
+        p.Ui(Sub()
+                 f.rtBox.SelectionFont = New Font(FontFamily.GenericMonospace, 10, FontStyle.Italic)
+                 f.KryptonButton36.PerformClick()
+             End Sub)
+        Assert.Equal(FontFamily.GenericMonospace.Name & " 12 Italic", SelectedFont())
+        p.Ui(Sub() f.KryptonButton33.PerformClick())
+        Assert.Equal(FontFamily.GenericMonospace.Name & " 10 Italic", SelectedFont())
     End Sub
+
+    Private Function SelectedFont() As String
+        Return p.Ui(Function() f.rtBox.SelectionFont.Name & " " & f.rtBox.SelectionFont.Size & " " & f.rtBox.SelectionFont.Style.ToString())
+    End Function
 
     <Fact>
     Public Sub FontSizeBelowTheLimitIsToldSo()
@@ -205,9 +228,10 @@ Public Class NoteTests
                  f.btnPoz10.PerformClick()
                  f.rtBox.Text = "colour me"
                  f.rtBox.SelectAll()
+                 f.rtBox.SelectionFont = New Font(FontFamily.GenericMonospace, 10, FontStyle.Bold)
                  f.KryptonNumericUpDown2.Value = 20
              End Sub)
-        Assert.Equal(20, p.Ui(Function() f.rtBox.SelectionFont.Size))
+        Assert.Equal(FontFamily.GenericMonospace.Name & " 20 Bold", SelectedFont())
         Dim fonts As Form = p.Modal(Sub() f.KryptonButton21.PerformClick())
         p.Ui(Sub() Program.AllControls(fonts).OfType(Of ListBox)().First(Function(l) l.Items.Contains("14")).SelectedItem = "14")
         p.Answer(fonts, DialogResult.OK)
