@@ -179,7 +179,8 @@ Partial Public Class Form1
 
     Private Sub KryptonButton36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton36.Click
         Try
-            If rtBox.SelectionFont IsNot Nothing Then rtBox.SelectionFont = New Font(rtBox.SelectionFont.FontFamily, rtBox.SelectionFont.Size + 2, rtBox.SelectionFont.Style)
+            Dim fontnow As Font = rtBox.SelectionFont
+            If fontnow IsNot Nothing Then rtBox.SelectionFont = New Font(fontnow.FontFamily, fontnow.Size + 2, fontnow.Style)
         Catch ex As Exception
             MsgBox("Byl dosažen limit velikosti písma")
         End Try
@@ -187,7 +188,8 @@ Partial Public Class Form1
 
     Private Sub KryptonButton33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton33.Click
         Try
-            If rtBox.SelectionFont IsNot Nothing Then rtBox.SelectionFont = New Font(rtBox.SelectionFont.FontFamily, rtBox.SelectionFont.Size - 2, rtBox.SelectionFont.Style)
+            Dim fontnow As Font = rtBox.SelectionFont
+            If fontnow IsNot Nothing Then rtBox.SelectionFont = New Font(fontnow.FontFamily, fontnow.Size - 2, fontnow.Style)
         Catch ex As Exception
             MsgBox("Byl dosažen limit velikosti písma")
         End Try

@@ -12,9 +12,9 @@ Namespace rtbPrint
         ''' left out, and Mono's LoadFile keeps the undo history and raises no TextChanged.
         ''' </summary>
         Public Shadows Sub LoadFile(ByVal path As String, ByVal fileType As RichTextBoxStreamType)
-            Dim bytes As System.Text.Encoding = System.Text.Encoding.GetEncoding(28591)
-            Dim rtf As String = System.Text.RegularExpressions.Regex.Replace(IO.File.ReadAllText(path, bytes), "\\par\s*}\s*$", "}")
-            MyBase.LoadFile(New IO.MemoryStream(bytes.GetBytes(rtf)), fileType)
+            Dim latin1 As System.Text.Encoding = System.Text.Encoding.GetEncoding(28591)
+            Dim rtf As String = System.Text.RegularExpressions.Regex.Replace(IO.File.ReadAllText(path, latin1), "\\par\s*}\s*$", "}")
+            MyBase.LoadFile(New IO.MemoryStream(latin1.GetBytes(rtf)), fileType)
             ClearUndo()
             OnTextChanged(EventArgs.Empty)
         End Sub
