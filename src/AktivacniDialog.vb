@@ -18,7 +18,7 @@ Public Class AktivacniDialog
     ''' a successful activation. Every close attempt below 200, refused or not, also sets the bar
     ''' back to 1, so the whole wait starts over.
     ''' </summary>
-    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub AktivacniDialog_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If intProgressBar < 200 Then 'zatím není zobrazeno tlačítko přeskočit
             If booOdejít = False Then   'nesmí odejít bez přeskočení
                 e.Cancel = True

@@ -95,7 +95,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub LoadTooltips()
+    Private Sub LoadNoteNames()
         btnPoz1.Text = ini.ReadString("NazevPozn", "white", "Bez názvu")
         btnPoz2.Text = ini.ReadString("NazevPozn", "yellow", "Bez názvu")
         btnPoz3.Text = ini.ReadString("NazevPozn", "orange", "Bez názvu")
@@ -195,11 +195,11 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub KryptonButton34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VložitToolStripMenuItem.Click
+    Private Sub VložitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VložitToolStripMenuItem.Click
         rtBox.Paste()
     End Sub
 
-    Private Sub KryptonButton35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KopírovatToolStripMenuItem.Click
+    Private Sub KopírovatToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KopírovatToolStripMenuItem.Click
         rtBox.Copy()
     End Sub
 
@@ -355,7 +355,7 @@ Partial Public Class Form1
         checkPrint = 0
     End Sub
 
-    Private Sub KryptonButton27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReaktivaceToolStripMenuItem.Click
+    Private Sub ReaktivaceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReaktivaceToolStripMenuItem.Click
         AktivacniDialog.ShowDialog()
 
     End Sub
@@ -365,10 +365,10 @@ Partial Public Class Form1
         Try
             My.Computer.Network.DownloadFile("http://notes.example/aktual/vergmym.txt", My.Application.Info.DirectoryPath & "/dwn.txt", Nothing, Nothing, False, 999999, True)
             FileOpen(1, My.Application.Info.DirectoryPath & "\dwn.txt", OpenMode.Input)
-            Dim verzeco As String = LineInput(1)
+            Dim radek As String = LineInput(1)
             FileClose(1)
-            If New Version(verzeco) > New Version(verzeprogramu) Then
-                If MsgBox("Byla nalezena novější verze " & verzeco & vbCrLf & "Chcete jí stáhnout a nainstalovat?", MsgBoxStyle.YesNo, "Kontrola aktualizací") = MsgBoxResult.Yes Then
+            If New Version(radek) > New Version(verzeprogramu) Then
+                If MsgBox("Byla nalezena novější verze " & radek & vbCrLf & "Chcete jí stáhnout a nainstalovat?", MsgBoxStyle.YesNo, "Kontrola aktualizací") = MsgBoxResult.Yes Then
                     My.Computer.Network.DownloadFile("http://notes.example/download/gmym.exe", My.Application.Info.DirectoryPath & "\gmym.exe", Nothing, Nothing, True, 999999, True)
                     Process.Start(My.Application.Info.DirectoryPath & "\gmym.exe")
                 End If
@@ -495,7 +495,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub rtBox_SelectionChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rtBox.SelectionChanged
+    Private Sub rtBox_SelectionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rtBox.SelectionChanged
         Try
             KryptonColorButton1.SelectedColor = rtBox.SelectionColor
         Catch ex As Exception
@@ -535,11 +535,11 @@ Partial Public Class Form1
         KryptonManager1.GlobalPaletteMode = ComponentFactory.Krypton.Toolkit.PaletteModeManager.Office2007Silver
     End Sub
 
-    Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles KontrolaNoveVerze.DoWork
+    Private Sub KontrolaNoveVerze_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles KontrolaNoveVerze.DoWork
         Kontrolanovéverze()
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SkrýtDoOznamovacíOblasti(ByVal sender As System.Object, ByVal e As System.EventArgs)
         NotifyIcon1.Visible = True
         Me.ShowInTaskbar = False
 
@@ -563,7 +563,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Form1_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Resize
-        If Me.WindowState = FormWindowState.Minimized And chbAutoHide.Checked = True Then Button1_Click(sender, e)
+        If Me.WindowState = FormWindowState.Minimized And chbAutoHide.Checked = True Then SkrýtDoOznamovacíOblasti(sender, e)
     End Sub
 
     Private Sub NotifyIcon1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NotifyIcon1.Click

@@ -39,11 +39,11 @@ Partial Public Class Form1
         početzměn = 0
         tslZpráva.Text = "Poznámka otevřena"
         ToolStripProgressBar1.Value = 0
-        Dim nnnn As String = ini.ReadString("NazevPozn", colorka, "Bez názvu")
-        KryptonHeader1.Values.Heading = nnnn
-        ToolStripTextBox1.Text = nnnn
+        Dim název As String = ini.ReadString("NazevPozn", colorka, "Bez názvu")
+        KryptonHeader1.Values.Heading = název
+        ToolStripTextBox1.Text = název
         velikostpoznamky()
-        LoadTooltips()
+        LoadNoteNames()
         'Mono keeps the undo history when a note is loaded, where Windows empties it, and adds all typing to its
         'last typing step: Zpět would take what was typed in other notes away from this one.
         rtBox.ClearUndo()
@@ -76,21 +76,21 @@ Partial Public Class Form1
         Try
             Dim f As System.IO.FileInfo
             f = My.Computer.FileSystem.GetFileInfo(cestapoznámky)
-            Dim vel As Single, vel2 As String
+            Dim vel As Single, jednotka As String
             Select Case f.Length
                 Case 0 To 1024
                     vel = f.Length
-                    vel2 = " bajtů"
+                    jednotka = " bajtů"
                 Case 1025 To 1048576
                     vel = f.Length / 1024
-                    vel2 = " kB"
+                    jednotka = " kB"
                 Case 1048576 To 1073741824
                     vel = f.Length / 1048576
-                    vel2 = " MB"
+                    jednotka = " MB"
             End Select
             vel = vel * 100
             vel = Int(vel) / 100
-            velikostsouboru = vel & vel2
+            velikostsouboru = vel & jednotka
 
         Catch ex As Exception
             KryptonHeader1.Values.Description = "Počet znaků: " & rtBox.Text.Length & "; Velikost souboru: ?"
@@ -262,7 +262,7 @@ Partial Public Class Form1
             chbAutoUpdate.Checked = False
         End If
 
-        LoadTooltips()
+        LoadNoteNames()
     End Sub
 
 
