@@ -100,8 +100,7 @@ Partial Public Class Form1
     Private Sub Form1_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         UložitZměny()
         ini.Write("Settings", "Last", colorka)
-        Dim opa As String = Me.Opacity
-        ini.Write("Settings", "Opa", opa)
+        ini.Write("Settings", "Opa", Me.Opacity)
         ini.Write("Settings", "LocX", Me.Location.X)
         ini.Write("Settings", "LocY", Me.Location.Y)
         If chbSaveLoc.Checked = True Then
@@ -174,9 +173,8 @@ Partial Public Class Form1
         If ini.ReadString("Settings", "Conti", "True") = "True" Then
             chbOpenLast.Checked = True
             Try
-                Dim last As String = ini.ReadString("Settings", "Last", "nothing")
-                colorka = last
-                Select Case last
+                colorka = ini.ReadString("Settings", "Last", "nothing")
+                Select Case colorka
 
                     Case "nothing"
 

@@ -13,10 +13,6 @@ Partial Public Class Form1
 
     Friend WithEvents ToolStripMenuItem9 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem10 As System.Windows.Forms.ToolStripMenuItem
-    ''' <summary>
-    ''' One KryptonCommand can be attached to several controls. Its Execute event fires from any of
-    ''' them, and its Enabled and Checked state is reflected on all of them.
-    ''' </summary>
     Friend WithEvents KontrolaAktivace As ComponentFactory.Krypton.Toolkit.KryptonCommand
     Friend WithEvents AktivaceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents StavAktivaceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -28,18 +24,12 @@ Partial Public Class Form1
 
     Dim colorka As String
     Dim cestapoznámky As String
-    ''' <summary>
-    ''' This Integer starts at 0.
-    ''' </summary>
     Dim početzměn As Integer
     Dim cursorposition As Integer
     Dim checkPrint As Integer
 
 
     Dim stavaktivace As String
-    ''' <summary>
-    ''' This Boolean starts as False, so code reading it before assignment sees False.
-    ''' </summary>
     Dim kontrolastavuaktivace As Boolean
 
 
